@@ -22,6 +22,8 @@ Partial Public Class Form1
     ''' </summary>
     Dim NotifyJmenoAHeslo(1) As String
     Dim nwebbrowser As New WebBrowser
+    Dim našeptávacíHodnota As Integer
+    Dim MYjumplist As Microsoft.WindowsAPICodePack.Taskbar.JumpList
 
     Public Sub New()
         InitializeComponent()

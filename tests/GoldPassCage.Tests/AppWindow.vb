@@ -1,0 +1,128 @@
+Imports System.Linq
+Imports System.Reflection
+Imports System.Threading
+Imports Gold_PassCage
+
+''' <summary>
+''' Shows Form1 on a UI thread of its own, from a clean application folder, as the program's start
+''' shows it; waits until the licence nag lets the window go and answers the message boxes it opens.
+''' </summary>
+Public Class AppWindow
+    Implements IDisposable
+
+    Public Shared ReadOnly Folder As String = AppDomain.CurrentDomain.BaseDirectory
+    ' The application framework signs the Windows user in before the start; My.User.Name is "host\user".
+    Public Shared ReadOnly UserName As String = SignIn()
+    Public Shared ReadOnly UserFolder As String = Path.Combine(Folder, UserName.Replace("\"c, "/"c))
+    Public Shared ReadOnly PassFile As String = Path.Combine(UserFolder, "passfile.gpc")
+    Public Shared ReadOnly SetIni As String = Path.Combine(Folder, "set.ini")
+
+    Public Form As Form1
+    Private ReadOnly shown As New ManualResetEventSlim()
+    Private ReadOnly answers As New Queue(Of String)
+    Private ReadOnly messageTexts As New List(Of String)
+    Private ReadOnly answered As New HashSet(Of Form)
+
+    Private Shared Function SignIn() As String
+        AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
+        Return Security.Principal.WindowsIdentity.GetCurrent().Name
+    End Function
+
+    Public Sub New()
+        For Each leftover In {"set.ini", "pass.dll", "dwn.txt", "dwn"}
+            File.Delete(Path.Combine(Folder, leftover))
+        Next
+        For Each leftover In {Path.Combine(Folder, UserName.Split("\"c)(0)), Path.Combine(Folder, "test"), Path.Combine(Folder, CStr(Now.Month))}
+            If Directory.Exists(leftover) Then Directory.Delete(leftover, True)
+        Next
+        Prepare()
+        Dim ui As New Thread(AddressOf Run)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
+        ui.Start()
+        shown.Wait()
+    End Sub
+
+    ''' <summary>What a test class puts into the folder before the start.</summary>
+    Protected Overridable Sub Prepare()
+    End Sub
+
+    Private Sub Run()
+        Form = New Form1()
+        Dim watcher As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler watcher.Tick, AddressOf AnswerDialogs
+        watcher.Start()
+        AddHandler Form.Shown, Sub() shown.Set()
+        Application.Run(Form)
+    End Sub
+
+    ''' <summary>Waits until the window is enabled, which the licence nag delays about 10 s.</summary>
+    Public Function Ready() As AppWindow
+        WaitFor(Function() Form.Enabled)
+        Return Me
+    End Function
+
+    ''' <summary>The answer (a button's text) to the next message box; without one the last button is pressed.</summary>
+    Public Sub Answer(ByVal button As String)
+        SyncLock answers
+            answers.Enqueue(button)
+        End SyncLock
+    End Sub
+
+    ''' <summary>The text of every message box shown so far; reading it forgets them.</summary>
+    Public Function Messages() As List(Of String)
+        SyncLock messageTexts
+            Dim seen As New List(Of String)(messageTexts)
+            messageTexts.Clear()
+            Return seen
+        End SyncLock
+    End Function
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            Dim textField As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If textField Is Nothing OrElse Not answered.Add(dialog) Then Continue For
+            SyncLock messageTexts
+                messageTexts.Add(CStr(textField.GetValue(dialog)))
+            End SyncLock
+            Dim buttons As List(Of Button) = dialog.Controls.OfType(Of Button)().ToList()
+            Dim choice As Button = buttons.Last()
+            SyncLock answers
+                If answers.Count > 0 Then
+                    Dim wanted As String = answers.Dequeue()
+                    choice = buttons.First(Function(b) b.Text = wanted)
+                End If
+            End SyncLock
+            choice.PerformClick()
+        Next
+    End Sub
+
+    ''' <summary>Runs an action on the window's thread, as a user's click or key runs.</summary>
+    Public Sub Act(ByVal action As Action)
+        Form.Invoke(action)
+    End Sub
+
+    Public Function Read(Of T)(ByVal value As Func(Of T)) As T
+        Return CType(Form.Invoke(value), T)
+    End Function
+
+    ''' <summary>Selects a tab, then clicks a button on it.</summary>
+    Public Sub Click(ByVal page As DevExpress.XtraTab.XtraTabPage, ByVal button As IButtonControl)
+        Act(Sub()
+                Form.XtraTabControl2.SelectedTabPage = page
+                button.PerformClick()
+            End Sub)
+    End Sub
+
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim limit As Date = Now.AddSeconds(seconds)
+        While Not Read(condition)
+            If Now > limit Then Throw New TimeoutException("The window did not get there in " & seconds & " s")
+            Thread.Sleep(100)
+        End While
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Form.IsDisposed Then Act(Sub() Form.Close())
+    End Sub
+End Class
