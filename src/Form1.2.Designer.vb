@@ -6,6 +6,7 @@ Partial Class Form1
     'Neupravujte ji pomocí editoru zdrojového kódu.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponentPart2()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Me.KryptonLabel58.Size = New System.Drawing.Size(206, 29)
         Me.KryptonLabel58.TabIndex = 15
         Me.KryptonLabel58.Values.Text = "Heslem chráněná data"
@@ -228,6 +229,7 @@ Partial Class Form1
         '
         'KryptonGroup15.Panel
         '
+        Me.KryptonGroup15.Panel.Controls.Add(Me.KryptonGroup24)
         Me.KryptonGroup15.Panel.Controls.Add(Me.KryptonGroup19)
         Me.KryptonGroup15.Panel.Controls.Add(Me.KryptonGroup18)
         Me.KryptonGroup15.Panel.Controls.Add(Me.KryptonGroup17)
@@ -241,20 +243,61 @@ Partial Class Form1
         Me.KryptonGroup15.StateCommon.Border.DrawBorders = ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.None
         Me.KryptonGroup15.TabIndex = 5
         '
+        'KryptonGroup24
+        '
+        Me.KryptonGroup24.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.KryptonGroup24.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupToolbarContainer
+        Me.KryptonGroup24.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.GroupToolbarContainer
+        Me.KryptonGroup24.Location = New System.Drawing.Point(686, 451)
+        Me.KryptonGroup24.Name = "KryptonGroup24"
+        '
+        'KryptonGroup24.Panel
+        '
+        Me.KryptonGroup24.Panel.Controls.Add(Me.KryptonButton20)
+        Me.KryptonGroup24.Panel.Controls.Add(Me.KryptonLabel82)
+        Me.KryptonGroup24.Size = New System.Drawing.Size(112, 64)
+        Me.KryptonGroup24.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup24.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup24.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
+        Me.KryptonGroup24.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+        Me.KryptonGroup24.StateCommon.Border.Rounding = 4
+        Me.KryptonGroup24.TabIndex = 9
+        '
+        'KryptonButton20
+        '
+        Me.KryptonButton20.Location = New System.Drawing.Point(8, 32)
+        Me.KryptonButton20.Name = "KryptonButton20"
+        Me.KryptonButton20.Size = New System.Drawing.Size(90, 25)
+        Me.KryptonButton20.TabIndex = 0
+        Me.KryptonButton20.Values.Text = "Zálohovat"
+        '
+        'KryptonLabel82
+        '
+        Me.KryptonLabel82.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.MiniBold
+        Me.KryptonLabel82.Location = New System.Drawing.Point(3, 3)
+        Me.KryptonLabel82.Name = "KryptonLabel82"
+        Me.KryptonLabel82.Size = New System.Drawing.Size(103, 26)
+        Me.KryptonLabel82.StateCommon.ShortText.Color1 = System.Drawing.Color.FromArgb(CType(CType(30, Byte), Integer), CType(CType(57, Byte), Integer), CType(CType(91, Byte), Integer))
+        Me.KryptonLabel82.TabIndex = 28
+        Me.KryptonLabel82.Values.Text = "Záloha"
+        '
         'KryptonGroup19
         '
         Me.KryptonGroup19.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.KryptonGroup19.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupToolbarContainer
         Me.KryptonGroup19.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.GroupToolbarContainer
-        Me.KryptonGroup19.Location = New System.Drawing.Point(686, 242)
+        Me.KryptonGroup19.Location = New System.Drawing.Point(686, 213)
         Me.KryptonGroup19.Name = "KryptonGroup19"
         '
         'KryptonGroup19.Panel
         '
         Me.KryptonGroup19.Panel.Controls.Add(Me.KryptonLabel68)
         Me.KryptonGroup19.Panel.Controls.Add(Me.KryptonCheckButton1)
-        Me.KryptonGroup19.Size = New System.Drawing.Size(112, 79)
+        Me.KryptonGroup19.Size = New System.Drawing.Size(112, 64)
         Me.KryptonGroup19.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup19.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup19.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
@@ -277,7 +320,7 @@ Partial Class Form1
         'KryptonCheckButton1
         '
         Me.KryptonCheckButton1.Checked = True
-        Me.KryptonCheckButton1.Location = New System.Drawing.Point(8, 35)
+        Me.KryptonCheckButton1.Location = New System.Drawing.Point(8, 32)
         Me.KryptonCheckButton1.Name = "KryptonCheckButton1"
         Me.KryptonCheckButton1.Size = New System.Drawing.Size(90, 25)
         Me.KryptonCheckButton1.TabIndex = 0
@@ -298,7 +341,7 @@ Partial Class Form1
         Me.KryptonGroup18.Panel.Controls.Add(Me.KryptonLabel67)
         Me.KryptonGroup18.Panel.Controls.Add(Me.KryptonButton11)
         Me.KryptonGroup18.Panel.Controls.Add(Me.KryptonButton12)
-        Me.KryptonGroup18.Size = New System.Drawing.Size(112, 148)
+        Me.KryptonGroup18.Size = New System.Drawing.Size(112, 134)
         Me.KryptonGroup18.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup18.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup18.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
@@ -310,7 +353,7 @@ Partial Class Form1
         '
         'KryptonButton13
         '
-        Me.KryptonButton13.Location = New System.Drawing.Point(6, 107)
+        Me.KryptonButton13.Location = New System.Drawing.Point(6, 103)
         Me.KryptonButton13.Name = "KryptonButton13"
         Me.KryptonButton13.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton13.TabIndex = 2
@@ -328,7 +371,7 @@ Partial Class Form1
         '
         'KryptonButton11
         '
-        Me.KryptonButton11.Location = New System.Drawing.Point(6, 51)
+        Me.KryptonButton11.Location = New System.Drawing.Point(6, 47)
         Me.KryptonButton11.Name = "KryptonButton11"
         Me.KryptonButton11.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton11.TabIndex = 0
@@ -336,7 +379,7 @@ Partial Class Form1
         '
         'KryptonButton12
         '
-        Me.KryptonButton12.Location = New System.Drawing.Point(6, 79)
+        Me.KryptonButton12.Location = New System.Drawing.Point(6, 75)
         Me.KryptonButton12.Name = "KryptonButton12"
         Me.KryptonButton12.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton12.TabIndex = 1
@@ -348,14 +391,14 @@ Partial Class Form1
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.KryptonGroup17.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupToolbarContainer
         Me.KryptonGroup17.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.GroupToolbarContainer
-        Me.KryptonGroup17.Location = New System.Drawing.Point(686, 157)
+        Me.KryptonGroup17.Location = New System.Drawing.Point(686, 143)
         Me.KryptonGroup17.Name = "KryptonGroup17"
         '
         'KryptonGroup17.Panel
         '
         Me.KryptonGroup17.Panel.Controls.Add(Me.KryptonButton14)
         Me.KryptonGroup17.Panel.Controls.Add(Me.KryptonLabel65)
-        Me.KryptonGroup17.Size = New System.Drawing.Size(112, 79)
+        Me.KryptonGroup17.Size = New System.Drawing.Size(112, 64)
         Me.KryptonGroup17.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup17.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup17.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
@@ -367,7 +410,7 @@ Partial Class Form1
         '
         'KryptonButton14
         '
-        Me.KryptonButton14.Location = New System.Drawing.Point(7, 35)
+        Me.KryptonButton14.Location = New System.Drawing.Point(7, 32)
         Me.KryptonButton14.Name = "KryptonButton14"
         Me.KryptonButton14.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton14.TabIndex = 0
@@ -389,7 +432,7 @@ Partial Class Form1
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.KryptonGroup16.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupToolbarContainer
         Me.KryptonGroup16.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.GroupToolbarContainer
-        Me.KryptonGroup16.Location = New System.Drawing.Point(686, 327)
+        Me.KryptonGroup16.Location = New System.Drawing.Point(686, 283)
         Me.KryptonGroup16.Name = "KryptonGroup16"
         '
         'KryptonGroup16.Panel
@@ -397,7 +440,7 @@ Partial Class Form1
         Me.KryptonGroup16.Panel.Controls.Add(Me.KryptonButton15)
         Me.KryptonGroup16.Panel.Controls.Add(Me.KryptonButton10)
         Me.KryptonGroup16.Panel.Controls.Add(Me.KryptonLabel66)
-        Me.KryptonGroup16.Size = New System.Drawing.Size(112, 105)
+        Me.KryptonGroup16.Size = New System.Drawing.Size(112, 92)
         Me.KryptonGroup16.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup16.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup16.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
@@ -409,7 +452,7 @@ Partial Class Form1
         '
         'KryptonButton15
         '
-        Me.KryptonButton15.Location = New System.Drawing.Point(8, 35)
+        Me.KryptonButton15.Location = New System.Drawing.Point(8, 32)
         Me.KryptonButton15.Name = "KryptonButton15"
         Me.KryptonButton15.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton15.TabIndex = 0
@@ -417,7 +460,7 @@ Partial Class Form1
         '
         'KryptonButton10
         '
-        Me.KryptonButton10.Location = New System.Drawing.Point(8, 64)
+        Me.KryptonButton10.Location = New System.Drawing.Point(8, 60)
         Me.KryptonButton10.Name = "KryptonButton10"
         Me.KryptonButton10.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton10.TabIndex = 1
@@ -499,6 +542,8 @@ Partial Class Form1
         '
         'KryptonGroup12.Panel
         '
+        Me.KryptonGroup12.Panel.Controls.Add(Me.pbPassStrongEdit)
+        Me.KryptonGroup12.Panel.Controls.Add(Me.KryptonLinkLabel1)
         Me.KryptonGroup12.Panel.Controls.Add(Me.KryptonButton16)
         Me.KryptonGroup12.Panel.Controls.Add(Me.KryptonLabel42)
         Me.KryptonGroup12.Panel.Controls.Add(Me.KryptonLabel47)
@@ -523,6 +568,23 @@ Partial Class Form1
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonGroup12.StateCommon.Border.Rounding = 4
         Me.KryptonGroup12.TabIndex = 2
+        '
+        'pbPassStrongEdit
+        '
+        Me.pbPassStrongEdit.Location = New System.Drawing.Point(355, 117)
+        Me.pbPassStrongEdit.Name = "pbPassStrongEdit"
+        Me.pbPassStrongEdit.Properties.LookAndFeel.SkinName = "The Asphalt World"
+        Me.pbPassStrongEdit.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.pbPassStrongEdit.Size = New System.Drawing.Size(94, 10)
+        Me.pbPassStrongEdit.TabIndex = 27
+        '
+        'KryptonLinkLabel1
+        '
+        Me.KryptonLinkLabel1.Location = New System.Drawing.Point(352, 128)
+        Me.KryptonLinkLabel1.Name = "KryptonLinkLabel1"
+        Me.KryptonLinkLabel1.Size = New System.Drawing.Size(60, 16)
+        Me.KryptonLinkLabel1.TabIndex = 28
+        Me.KryptonLinkLabel1.Values.Text = "Síla hesla"
         '
         'KryptonButton16
         '
@@ -641,7 +703,7 @@ Partial Class Form1
         Me.tbEditPass.Location = New System.Drawing.Point(134, 119)
         Me.tbEditPass.Name = "tbEditPass"
         Me.tbEditPass.PasswordChar = Global.Microsoft.VisualBasic.ChrW(8226)
-        Me.tbEditPass.Size = New System.Drawing.Size(315, 20)
+        Me.tbEditPass.Size = New System.Drawing.Size(215, 20)
         Me.tbEditPass.TabIndex = 3
         '
         'KryptonGroup11
@@ -653,6 +715,8 @@ Partial Class Form1
         '
         'KryptonGroup11.Panel
         '
+        Me.KryptonGroup11.Panel.Controls.Add(Me.KryptonLinkLabel2)
+        Me.KryptonGroup11.Panel.Controls.Add(Me.pbPassStrong)
         Me.KryptonGroup11.Panel.Controls.Add(Me.KryptonLabel41)
         Me.KryptonGroup11.Panel.Controls.Add(Me.KryptonLabel36)
         Me.KryptonGroup11.Panel.Controls.Add(Me.KryptonLabel37)
@@ -673,6 +737,23 @@ Partial Class Form1
                     Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonGroup11.StateCommon.Border.Rounding = 4
         Me.KryptonGroup11.TabIndex = 1
+        '
+        'KryptonLinkLabel2
+        '
+        Me.KryptonLinkLabel2.Location = New System.Drawing.Point(352, 137)
+        Me.KryptonLinkLabel2.Name = "KryptonLinkLabel2"
+        Me.KryptonLinkLabel2.Size = New System.Drawing.Size(60, 16)
+        Me.KryptonLinkLabel2.TabIndex = 15
+        Me.KryptonLinkLabel2.Values.Text = "Síla hesla"
+        '
+        'pbPassStrong
+        '
+        Me.pbPassStrong.Location = New System.Drawing.Point(355, 126)
+        Me.pbPassStrong.Name = "pbPassStrong"
+        Me.pbPassStrong.Properties.LookAndFeel.SkinName = "The Asphalt World"
+        Me.pbPassStrong.Properties.LookAndFeel.UseDefaultLookAndFeel = False
+        Me.pbPassStrong.Size = New System.Drawing.Size(94, 10)
+        Me.pbPassStrong.TabIndex = 14
         '
         'KryptonLabel41
         '
@@ -754,7 +835,7 @@ Partial Class Form1
         Me.tbPassword.Name = "tbPassword"
         Me.tbPassword.PasswordChar = Global.Microsoft.VisualBasic.ChrW(8226)
         Me.tbPassword.ReadOnly = True
-        Me.tbPassword.Size = New System.Drawing.Size(315, 20)
+        Me.tbPassword.Size = New System.Drawing.Size(215, 20)
         Me.tbPassword.TabIndex = 3
         '
         'tbComment
@@ -810,14 +891,14 @@ Partial Class Form1
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.KryptonGroup14.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupToolbarContainer
         Me.KryptonGroup14.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.GroupToolbarContainer
-        Me.KryptonGroup14.Location = New System.Drawing.Point(686, 438)
+        Me.KryptonGroup14.Location = New System.Drawing.Point(686, 381)
         Me.KryptonGroup14.Name = "KryptonGroup14"
         '
         'KryptonGroup14.Panel
         '
         Me.KryptonGroup14.Panel.Controls.Add(Me.KryptonButton9)
         Me.KryptonGroup14.Panel.Controls.Add(Me.KryptonLabel60)
-        Me.KryptonGroup14.Size = New System.Drawing.Size(112, 79)
+        Me.KryptonGroup14.Size = New System.Drawing.Size(112, 64)
         Me.KryptonGroup14.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup14.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
         Me.KryptonGroup14.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.OneNote
@@ -829,7 +910,7 @@ Partial Class Form1
         '
         'KryptonButton9
         '
-        Me.KryptonButton9.Location = New System.Drawing.Point(8, 35)
+        Me.KryptonButton9.Location = New System.Drawing.Point(8, 32)
         Me.KryptonButton9.Name = "KryptonButton9"
         Me.KryptonButton9.Size = New System.Drawing.Size(90, 25)
         Me.KryptonButton9.TabIndex = 0
@@ -844,6 +925,153 @@ Partial Class Form1
         Me.KryptonLabel60.StateCommon.ShortText.Color1 = System.Drawing.Color.FromArgb(CType(CType(30, Byte), Integer), CType(CType(57, Byte), Integer), CType(CType(91, Byte), Integer))
         Me.KryptonLabel60.TabIndex = 28
         Me.KryptonLabel60.Values.Text = "Změna hl. hesla"
+        '
+        'PictureBox6
+        '
+        Me.PictureBox6.BackColor = System.Drawing.Color.Transparent
+        Me.PictureBox6.Image = CType(resources.GetObject("PictureBox6.Image"), System.Drawing.Image)
+        Me.PictureBox6.Location = New System.Drawing.Point(200, 233)
+        Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Size = New System.Drawing.Size(60, 65)
+        Me.PictureBox6.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox6.TabIndex = 37
+        Me.PictureBox6.TabStop = False
+        '
+        'XtraTabPage1
+        '
+        Me.XtraTabPage1.Controls.Add(Me.PictureBox3)
+        Me.XtraTabPage1.Controls.Add(Me.KryptonGroup22)
+        Me.XtraTabPage1.Controls.Add(Me.KryptonGroup23)
+        Me.XtraTabPage1.Image = CType(resources.GetObject("XtraTabPage1.Image"), System.Drawing.Image)
+        Me.XtraTabPage1.Name = "XtraTabPage1"
+        Me.XtraTabPage1.Size = New System.Drawing.Size(804, 565)
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.BackColor = System.Drawing.Color.Transparent
+        Me.PictureBox3.Image = CType(resources.GetObject("PictureBox3.Image"), System.Drawing.Image)
+        Me.PictureBox3.Location = New System.Drawing.Point(630, 303)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(170, 256)
+        Me.PictureBox3.SizeMode = System.Windows.Forms.PictureBoxSizeMode.AutoSize
+        Me.PictureBox3.TabIndex = 21
+        Me.PictureBox3.TabStop = False
+        '
+        'KryptonGroup22
+        '
+        Me.KryptonGroup22.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupCustom1
+        Me.KryptonGroup22.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.HeaderCustom2
+        Me.KryptonGroup22.Location = New System.Drawing.Point(8, 116)
+        Me.KryptonGroup22.Name = "KryptonGroup22"
+        '
+        'KryptonGroup22.Panel
+        '
+        Me.KryptonGroup22.Panel.Controls.Add(Me.KryptonButton21)
+        Me.KryptonGroup22.Panel.Controls.Add(Me.KryptonLabel81)
+        Me.KryptonGroup22.Panel.Controls.Add(Me.KryptonButton30)
+        Me.KryptonGroup22.Panel.Controls.Add(Me.listZálohy)
+        Me.KryptonGroup22.Size = New System.Drawing.Size(600, 437)
+        Me.KryptonGroup22.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup22.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup22.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.Solid
+        Me.KryptonGroup22.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+        Me.KryptonGroup22.StateCommon.Border.Rounding = 4
+        Me.KryptonGroup22.TabIndex = 20
+        '
+        'KryptonButton21
+        '
+        Me.KryptonButton21.Location = New System.Drawing.Point(420, 69)
+        Me.KryptonButton21.Name = "KryptonButton21"
+        Me.KryptonButton21.Size = New System.Drawing.Size(112, 25)
+        Me.KryptonButton21.TabIndex = 2
+        Me.KryptonButton21.TabStop = False
+        Me.KryptonButton21.Values.Text = "Smazat"
+        '
+        'KryptonLabel81
+        '
+        Me.KryptonLabel81.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.TitlePanel
+        Me.KryptonLabel81.Location = New System.Drawing.Point(3, 3)
+        Me.KryptonLabel81.Name = "KryptonLabel81"
+        Me.KryptonLabel81.Size = New System.Drawing.Size(160, 29)
+        Me.KryptonLabel81.TabIndex = 13
+        Me.KryptonLabel81.Values.Text = "Uložené zálohy"
+        '
+        'KryptonButton30
+        '
+        Me.KryptonButton30.Location = New System.Drawing.Point(420, 38)
+        Me.KryptonButton30.Name = "KryptonButton30"
+        Me.KryptonButton30.Size = New System.Drawing.Size(112, 25)
+        Me.KryptonButton30.TabIndex = 1
+        Me.KryptonButton30.TabStop = False
+        Me.KryptonButton30.Values.Text = "Obnovit"
+        '
+        'listZálohy
+        '
+        Me.listZálohy.Location = New System.Drawing.Point(10, 38)
+        Me.listZálohy.Name = "listZálohy"
+        Me.listZálohy.Size = New System.Drawing.Size(400, 384)
+        Me.listZálohy.TabIndex = 0
+        '
+        'KryptonGroup23
+        '
+        Me.KryptonGroup23.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.KryptonGroup23.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupCustom1
+        Me.KryptonGroup23.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.HeaderCustom2
+        Me.KryptonGroup23.Location = New System.Drawing.Point(8, 10)
+        Me.KryptonGroup23.Name = "KryptonGroup23"
+        '
+        'KryptonGroup23.Panel
+        '
+        Me.KryptonGroup23.Panel.Controls.Add(Me.KryptonLabel84)
+        Me.KryptonGroup23.Panel.Controls.Add(Me.KryptonLabel85)
+        Me.KryptonGroup23.Panel.Controls.Add(Me.KryptonButton29)
+        Me.KryptonGroup23.Panel.Controls.Add(Me.KryptonLabel86)
+        Me.KryptonGroup23.Size = New System.Drawing.Size(790, 100)
+        Me.KryptonGroup23.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup23.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup23.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.Solid
+        Me.KryptonGroup23.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+        Me.KryptonGroup23.StateCommon.Border.Rounding = 4
+        Me.KryptonGroup23.TabIndex = 19
+        '
+        'KryptonLabel84
+        '
+        Me.KryptonLabel84.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.TitlePanel
+        Me.KryptonLabel84.Location = New System.Drawing.Point(3, 3)
+        Me.KryptonLabel84.Name = "KryptonLabel84"
+        Me.KryptonLabel84.Size = New System.Drawing.Size(125, 29)
+        Me.KryptonLabel84.TabIndex = 13
+        Me.KryptonLabel84.Values.Text = "Nová záloha"
+        '
+        'KryptonLabel85
+        '
+        Me.KryptonLabel85.Location = New System.Drawing.Point(10, 38)
+        Me.KryptonLabel85.Name = "KryptonLabel85"
+        Me.KryptonLabel85.Size = New System.Drawing.Size(470, 20)
+        Me.KryptonLabel85.TabIndex = 14
+        Me.KryptonLabel85.Values.Text = "Záloha je kopie souboru s hesly passfile.gpc, chráněná stejným hlavním heslem."
+        '
+        'KryptonButton29
+        '
+        Me.KryptonButton29.Location = New System.Drawing.Point(669, 64)
+        Me.KryptonButton29.Name = "KryptonButton29"
+        Me.KryptonButton29.Size = New System.Drawing.Size(112, 25)
+        Me.KryptonButton29.TabIndex = 0
+        Me.KryptonButton29.TabStop = False
+        Me.KryptonButton29.Values.Text = "Zálohovat nyní"
+        '
+        'KryptonLabel86
+        '
+        Me.KryptonLabel86.Location = New System.Drawing.Point(10, 64)
+        Me.KryptonLabel86.Name = "KryptonLabel86"
+        Me.KryptonLabel86.Size = New System.Drawing.Size(520, 20)
+        Me.KryptonLabel86.TabIndex = 15
+        Me.KryptonLabel86.Values.Text = "Ukládá se do složky Backup ve složce uživatele pod názvem s datem a časem zálohy."
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _
@@ -859,6 +1087,7 @@ Partial Class Form1
         Me.TabActivation.Controls.Add(Me.KryptonGroup6)
         Me.TabActivation.Controls.Add(Me.PanActZadávání)
         Me.TabActivation.Controls.Add(Me.KryptonLabel4)
+        Me.TabActivation.Controls.Add(Me.PictureBox4)
         Me.TabActivation.Image = CType(resources.GetObject("TabActivation.Image"), System.Drawing.Image)
         Me.TabActivation.Name = "TabActivation"
         Me.TabActivation.Size = New System.Drawing.Size(804, 565)
@@ -1135,14 +1364,173 @@ Partial Class Form1
         Me.KryptonLabel4.TabIndex = 9
         Me.KryptonLabel4.Values.Text = "Aktivace programu"
         '
+        'PictureBox4
+        '
+        Me.PictureBox4.BackColor = System.Drawing.Color.Transparent
+        Me.PictureBox4.Image = CType(resources.GetObject("PictureBox4.Image"), System.Drawing.Image)
+        Me.PictureBox4.Location = New System.Drawing.Point(766, 8)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(32, 32)
+        Me.PictureBox4.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox4.TabIndex = 16
+        Me.PictureBox4.TabStop = False
+        '
         'TabSettings
         '
+        Me.TabSettings.Controls.Add(Me.KryptonGroup21)
+        Me.TabSettings.Controls.Add(Me.KryptonGroup3)
         Me.TabSettings.Controls.Add(Me.panSetZměny)
         Me.TabSettings.Controls.Add(Me.KryptonGroup1)
         Me.TabSettings.Controls.Add(Me.KryptonLabel18)
         Me.TabSettings.Image = CType(resources.GetObject("TabSettings.Image"), System.Drawing.Image)
         Me.TabSettings.Name = "TabSettings"
         Me.TabSettings.Size = New System.Drawing.Size(804, 565)
+        '
+        'KryptonGroup21
+        '
+        Me.KryptonGroup21.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.KryptonGroup21.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupCustom1
+        Me.KryptonGroup21.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.HeaderCustom2
+        Me.KryptonGroup21.Location = New System.Drawing.Point(8, 357)
+        Me.KryptonGroup21.Name = "KryptonGroup21"
+        '
+        'KryptonGroup21.Panel
+        '
+        Me.KryptonGroup21.Panel.Controls.Add(Me.KryptonLabel80)
+        Me.KryptonGroup21.Panel.Controls.Add(Me.KryptonButton19)
+        Me.KryptonGroup21.Panel.Controls.Add(Me.KryptonLabel79)
+        Me.KryptonGroup21.Panel.Controls.Add(Me.KryptonButton18)
+        Me.KryptonGroup21.Panel.Controls.Add(Me.KryptonLabel78)
+        Me.KryptonGroup21.Size = New System.Drawing.Size(790, 100)
+        Me.KryptonGroup21.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup21.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup21.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.Solid
+        Me.KryptonGroup21.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+        Me.KryptonGroup21.StateCommon.Border.Rounding = 4
+        Me.KryptonGroup21.TabIndex = 16
+        '
+        'KryptonLabel80
+        '
+        Me.KryptonLabel80.LabelStyle = ComponentFactory.Krypton.Toolkit.LabelStyle.TitlePanel
+        Me.KryptonLabel80.Location = New System.Drawing.Point(3, 3)
+        Me.KryptonLabel80.Name = "KryptonLabel80"
+        Me.KryptonLabel80.Size = New System.Drawing.Size(142, 29)
+        Me.KryptonLabel80.TabIndex = 13
+        Me.KryptonLabel80.Values.Text = "Soubor s hesly"
+        '
+        'KryptonButton19
+        '
+        Me.KryptonButton19.Location = New System.Drawing.Point(669, 63)
+        Me.KryptonButton19.Name = "KryptonButton19"
+        Me.KryptonButton19.Size = New System.Drawing.Size(112, 25)
+        Me.KryptonButton19.TabIndex = 1
+        Me.KryptonButton19.TabStop = False
+        Me.KryptonButton19.Values.Text = "Importovat"
+        '
+        'KryptonLabel79
+        '
+        Me.KryptonLabel79.Location = New System.Drawing.Point(10, 66)
+        Me.KryptonLabel79.Name = "KryptonLabel79"
+        Me.KryptonLabel79.Size = New System.Drawing.Size(330, 20)
+        Me.KryptonLabel79.TabIndex = 15
+        Me.KryptonLabel79.Values.Text = "Import souboru s hesly (nahradí soubor tohoto uživatele):"
+        '
+        'KryptonButton18
+        '
+        Me.KryptonButton18.Location = New System.Drawing.Point(669, 35)
+        Me.KryptonButton18.Name = "KryptonButton18"
+        Me.KryptonButton18.Size = New System.Drawing.Size(112, 25)
+        Me.KryptonButton18.TabIndex = 0
+        Me.KryptonButton18.TabStop = False
+        Me.KryptonButton18.Values.Text = "Exportovat"
+        '
+        'KryptonLabel78
+        '
+        Me.KryptonLabel78.Location = New System.Drawing.Point(10, 38)
+        Me.KryptonLabel78.Name = "KryptonLabel78"
+        Me.KryptonLabel78.Size = New System.Drawing.Size(290, 20)
+        Me.KryptonLabel78.TabIndex = 14
+        Me.KryptonLabel78.Values.Text = "Export souboru s hesly do zvoleného umístění:"
+        '
+        'KryptonGroup3
+        '
+        Me.KryptonGroup3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.KryptonGroup3.GroupBackStyle = ComponentFactory.Krypton.Toolkit.PaletteBackStyle.GroupCustom1
+        Me.KryptonGroup3.GroupBorderStyle = ComponentFactory.Krypton.Toolkit.PaletteBorderStyle.HeaderCustom2
+        Me.KryptonGroup3.Location = New System.Drawing.Point(8, 201)
+        Me.KryptonGroup3.Name = "KryptonGroup3"
+        '
+        'KryptonGroup3.Panel
+        '
+        Me.KryptonGroup3.Panel.Controls.Add(Me.numJméno)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.KryptonLabel71)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.numClear)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.numHeslo)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.chbNašeptávání)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.KryptonLabel73)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.KryptonLabel74)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.KryptonLabel75)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.KryptonLabel76)
+        Me.KryptonGroup3.Panel.Controls.Add(Me.KryptonLabel72)
+        Me.KryptonGroup3.Size = New System.Drawing.Size(790, 150)
+        Me.KryptonGroup3.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup3.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer), CType(CType(244, Byte), Integer))
+        Me.KryptonGroup3.StateCommon.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.Solid
+        Me.KryptonGroup3.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+                    Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
+        Me.KryptonGroup3.StateCommon.Border.Rounding = 4
+        Me.KryptonGroup3.TabIndex = 15
+        '
+        'numJméno
+        '
+        Me.numJméno.Location = New System.Drawing.Point(284, 62)
+        Me.numJméno.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.numJméno.Name = "numJméno"
+        Me.numJméno.Size = New System.Drawing.Size(60, 22)
+        Me.numJméno.TabIndex = 20
+        '
+        'KryptonLabel71
+        '
+        Me.KryptonLabel71.Location = New System.Drawing.Point(189, 63)
+        Me.KryptonLabel71.Name = "KryptonLabel71"
+        Me.KryptonLabel71.Size = New System.Drawing.Size(201, 20)
+        Me.KryptonLabel71.TabIndex = 21
+        Me.KryptonLabel71.Values.Text = "Příprava jména:                           sek."
+        '
+        'numClear
+        '
+        Me.numClear.Location = New System.Drawing.Point(302, 118)
+        Me.numClear.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.numClear.Name = "numClear"
+        Me.numClear.Size = New System.Drawing.Size(45, 22)
+        Me.numClear.TabIndex = 24
+        '
+        'numHeslo
+        '
+        Me.numHeslo.Location = New System.Drawing.Point(284, 90)
+        Me.numHeslo.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.numHeslo.Name = "numHeslo"
+        Me.numHeslo.Size = New System.Drawing.Size(60, 22)
+        Me.numHeslo.TabIndex = 25
+        '
+        'chbNašeptávání
+        '
+        Me.chbNašeptávání.Location = New System.Drawing.Point(298, 37)
+        Me.chbNašeptávání.Name = "chbNašeptávání"
+        Me.chbNašeptávání.Size = New System.Drawing.Size(70, 20)
+        Me.chbNašeptávání.TabIndex = 16
+        Me.chbNašeptávání.TabStop = False
+        Me.chbNašeptávání.Values.Text = "Zapnuto"
+        '
+        'KryptonLabel73
+        '
+        Me.KryptonLabel73.Location = New System.Drawing.Point(5, 63)
+        Me.KryptonLabel73.Name = "KryptonLabel73"
     End Sub
 
     <System.Diagnostics.DebuggerStepThrough()> _

@@ -106,7 +106,7 @@ Namespace DevExpress.XtraTab
         Public Sub New()
             ' The pages have images and no text: a fixed width keeps every tab wide enough to click.
             SizeMode = TabSizeMode.Fixed
-            ItemSize = New Size(130, 24)
+            ItemSize = New Size(130, 20)
         End Sub
 
         Public Shadows ReadOnly Property TabPages As XtraTabPageCollection

@@ -140,9 +140,22 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
     End Class
 
+    ''' <summary>
+    ''' The form keeps the designer's layout as drawn: Mono's default font is wider than the one the
+    ''' layout was made with, and scaling to it stretches the anchored controls past the fixed window.
+    ''' </summary>
     Public Class KryptonForm
         Inherits Form
         Public ReadOnly Property StateInactive As New PaletteState(Nothing)
+
+        Protected Overrides Sub ScaleControl(ByVal factor As SizeF, ByVal specified As BoundsSpecified)
+        End Sub
+
+        Protected Overrides ReadOnly Property ScaleChildren As Boolean
+            Get
+                Return False
+            End Get
+        End Property
     End Class
 
     Public Class KryptonPanel
@@ -157,11 +170,15 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
     End Class
 
-    ''' <summary>A group is a panel that holds its controls in an inner, filling Panel.</summary>
+    ''' <summary>
+    ''' A group is a panel that holds its controls in an inner Panel of its own size. The inner
+    ''' panel is sized at once, not by docking, so that the anchored controls it holds measure their
+    ''' distances against its final size when the designer resumes its layout.
+    ''' </summary>
     Public Class KryptonGroup
         Inherits Panel
         Implements ISupportInitialize
-        Public ReadOnly Property Panel As New Panel With {.Dock = DockStyle.Fill}
+        Public ReadOnly Property Panel As New Panel
         Public ReadOnly Property StateCommon As PaletteState
         Public Property GroupBackStyle As PaletteBackStyle
         Public Property GroupBorderStyle As PaletteBorderStyle
@@ -170,6 +187,11 @@ Namespace ComponentFactory.Krypton.Toolkit
             StateCommon = New PaletteState(Me)
             BorderStyle = Windows.Forms.BorderStyle.FixedSingle
             Controls.Add(Panel)
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(ByVal e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            Panel.Size = ClientSize
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -208,6 +230,7 @@ Namespace ComponentFactory.Krypton.Toolkit
 
         Public Sub New()
             Values = New ContentValues(Me)
+            AutoSize = True
         End Sub
     End Class
 
@@ -263,6 +286,10 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public Property DrawBackground As Boolean
         Public Property PaletteMode As PaletteMode
         Public Property TrackBarSize As PaletteTrackBarSize
+
+        Public Sub New()
+            AutoSize = False
+        End Sub
     End Class
 
     Public Class KryptonManager
