@@ -115,7 +115,7 @@ Partial Public Class Form1
     Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' pass.dll is deleted on every close. An error is ignored.
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & "pass.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & "pass.dll")
         Catch ex As Exception
 
         End Try

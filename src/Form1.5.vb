@@ -171,6 +171,12 @@ Partial Public Class Form1
 
     End Sub
 
+    Private Sub KryptonButton11_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KryptonButton11.KeyDown
+        If e.Control And e.KeyCode = Keys.C Then
+            KryptonButton11_Click(Nothing, Nothing)
+        End If
+    End Sub
+
     Private Sub KryptonButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton12.Click
         Try
             If tbUsername.Text = "" Then
@@ -375,8 +381,21 @@ Partial Public Class Form1
     End Sub
 
     Private Sub tbEditPass_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbEditPass.TextChanged
-
+        pbPassStrongEdit.EditValue = SílaHesla(tbEditPass.Text)
     End Sub
+
+    ''' <summary>
+    ''' Rates a password from 0 to 100: 6 points a character up to 60, and 10 for each kind of
+    ''' character in it (lower case, upper case, digits, others).
+    ''' </summary>
+    Private Function SílaHesla(ByVal heslo As String) As Integer
+        Dim síla As Integer = Math.Min(heslo.Length * 6, 60)
+        If heslo.Any(AddressOf Char.IsLower) Then síla += 10
+        If heslo.Any(AddressOf Char.IsUpper) Then síla += 10
+        If heslo.Any(AddressOf Char.IsDigit) Then síla += 10
+        If heslo.Any(Function(znak) Not Char.IsLetterOrDigit(znak)) Then síla += 10
+        Return síla
+    End Function
 
     Private Sub KryptonLinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonLinkLabel1.LinkClicked
 
@@ -389,7 +408,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub tbPassword_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbPassword.TextChanged
-
+        pbPassStrong.EditValue = SílaHesla(tbPassword.Text)
     End Sub
 
     Private Sub KryptonButton18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton18.Click
@@ -462,7 +481,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonButton29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton29.Click
+    Private Sub KryptonButton29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton29.Click, KryptonButton20.Click
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc") = False Then
             MsgBox("Soubor s hesly nelze exportovat, protože neexistuje")
         Else
@@ -484,6 +503,39 @@ Partial Public Class Form1
                 XtraTabControl2_SelectedPageChanged(Nothing, Nothing)
             End If
 
+        End If
+    End Sub
+
+    Private Sub KryptonButton30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton30.Click
+        If listZálohy.SelectedIndex = -1 Then
+            MsgBox("Nejprve vyberte zálohu ze seznamu")
+        ElseIf MsgBox("Soubor s hesly bude nahrazen vybranou zálohou. Chcete pokračovat?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            Try
+                ' As with an import, the replaced file is kept as backup-passfile.gpc.
+                Try
+                    My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\backup-passfile.gpc")
+                Catch ex As Exception
+
+                End Try
+                Try
+                    My.Computer.FileSystem.RenameFile(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc", "backup-passfile.gpc")
+                Catch ex As Exception
+
+                End Try
+                My.Computer.FileSystem.CopyFile(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Backup\" & listZálohy.SelectedItem, My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc", True)
+                MsgBox("Záloha obnovena")
+            Catch ex As Exception
+                MsgBox("Problém při obnovení zálohy: " & ex.Message)
+            End Try
+        End If
+    End Sub
+
+    Private Sub KryptonButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton21.Click
+        If listZálohy.SelectedIndex = -1 Then
+            MsgBox("Nejprve vyberte zálohu ze seznamu")
+        ElseIf MsgBox("Opravdu chcete vybranou zálohu smazat?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\Backup\" & listZálohy.SelectedItem)
+            XtraTabControl2_SelectedPageChanged(Nothing, Nothing)
         End If
     End Sub
 End Class

@@ -25,7 +25,7 @@ Public Class AppWindow
 
     Private Shared Function SignIn() As String
         AppDomain.CurrentDomain.SetPrincipalPolicy(Security.Principal.PrincipalPolicy.WindowsPrincipal)
-        Return Security.Principal.WindowsIdentity.GetCurrent().Name
+        Return Gold_PassCage.My.MyProject.User.Name
     End Function
 
     Public Sub New()
@@ -81,11 +81,11 @@ Public Class AppWindow
     Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
         For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Dim textField As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If textField Is Nothing OrElse Not answered.Add(dialog) Then Continue For
+            Dim buttons As List(Of Button) = dialog.Controls.OfType(Of Button)().ToList()
+            If textField Is Nothing OrElse Not dialog.Visible OrElse buttons.Count = 0 OrElse Not answered.Add(dialog) Then Continue For
             SyncLock messageTexts
                 messageTexts.Add(CStr(textField.GetValue(dialog)))
             End SyncLock
-            Dim buttons As List(Of Button) = dialog.Controls.OfType(Of Button)().ToList()
             Dim choice As Button = buttons.Last()
             SyncLock answers
                 If answers.Count > 0 Then
@@ -114,6 +114,49 @@ Public Class AppWindow
             End Sub)
     End Sub
 
+    ''' <summary>Opens a tab afresh, through the home tab, as a user coming back to it.</summary>
+    Public Sub Open(ByVal page As DevExpress.XtraTab.XtraTabPage)
+        Act(Sub()
+                Form.XtraTabControl2.SelectedTabPage = Form.TabHome
+                Form.XtraTabControl2.SelectedTabPage = page
+            End Sub)
+    End Sub
+
+    ''' <summary>Opens the passwords tab and unlocks it; the first time it creates the master password.</summary>
+    Public Sub Unlock(ByVal master As String)
+        Open(Form.XtraTabPage2)
+        Act(Sub()
+                If Form.panPass.Visible Then
+                    Form.inputPass.Text = master
+                    Form.KryptonButton5.PerformClick()
+                Else
+                    Form.tbNewPass.Text = master
+                    Form.tbNewPass2.Text = master
+                    Form.btnVytvořeníHesla.PerformClick()
+                End If
+            End Sub)
+    End Sub
+
+    ''' <summary>Fills the edit fields of the unlocked passwords tab and saves the entry.</summary>
+    Public Sub AddEntry(ByVal title As String, ByVal url As String, ByVal user As String, ByVal password As String, ByVal master As String)
+        Act(Sub()
+                Form.tbEditTitle.Text = title
+                Form.tbEditUrl.Text = url
+                Form.tbEditUsername.Text = user
+                Form.tbEditPass.Text = password
+                Form.tbEditPass2.Text = password
+                Form.KryptonButton4.PerformClick()
+                Form.tbZápisPass.Text = master
+                Form.KryptonButton6.PerformClick()
+            End Sub)
+    End Sub
+
+    ''' <summary>Presses keys on a control that has the focus.</summary>
+    Public Sub PressKeys(ByVal target As Control, ByVal keys As Keys)
+        Dim onKeyDown As MethodInfo = GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Act(Sub() onKeyDown.Invoke(target, {New KeyEventArgs(keys)}))
+    End Sub
+
     Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
         Dim limit As Date = Now.AddSeconds(seconds)
         While Not Read(condition)
@@ -123,6 +166,8 @@ Public Class AppWindow
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not Form.IsDisposed Then Act(Sub() Form.Close())
+        If Not closed Then Act(Sub() Form.Close())
+        closed = True
     End Sub
+    Private closed As Boolean
 End Class
