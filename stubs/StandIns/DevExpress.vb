@@ -63,11 +63,13 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property Appearance As New XtraTabPageAppearance
 
         ''' <summary>A disabled page cannot be selected and its controls are disabled.</summary>
+        Private storedPageEnabled As Boolean = True
         Public Property PageEnabled As Boolean
             Get
-                Return Enabled
+                Return storedPageEnabled
             End Get
             Set(ByVal value As Boolean)
+                storedPageEnabled = value
                 Enabled = value
             End Set
         End Property
@@ -134,7 +136,8 @@ Namespace DevExpress.XtraTab
         End Property
 
         Protected Overrides Sub OnSelecting(ByVal e As TabControlCancelEventArgs)
-            If e.TabPage IsNot Nothing AndAlso Not e.TabPage.Enabled Then e.Cancel = True
+            Dim page As XtraTabPage = TryCast(e.TabPage, XtraTabPage)
+            If page IsNot Nothing AndAlso Not page.PageEnabled Then e.Cancel = True
             MyBase.OnSelecting(e)
         End Sub
 

@@ -29,13 +29,20 @@ Public Class AppWindow
     End Function
 
     Public Sub New()
-        For Each leftover In {"set.ini", "pass.dll", "dwn.txt", "dwn"}
-            File.Delete(Path.Combine(Folder, leftover))
+        Me.New(Nothing)
+    End Sub
+
+    ''' <param name="prepare">What a test puts into the folder before the start.</param>
+    ''' <param name="arguments">The program's command-line arguments.</param>
+    Protected Sub New(ByVal prepare As Action, ByVal ParamArray arguments As String())
+        For Each leftover In {"set.ini", "pass.dll", "dwn.txt", "dwn", CStr(Now.Month)}
+            If File.Exists(Path.Combine(Folder, leftover)) Then File.Delete(Path.Combine(Folder, leftover))
         Next
         For Each leftover In {Path.Combine(Folder, UserName.Split("\"c)(0)), Path.Combine(Folder, "test"), Path.Combine(Folder, CStr(Now.Month))}
             If Directory.Exists(leftover) Then Directory.Delete(leftover, True)
         Next
-        Prepare()
+        If prepare IsNot Nothing Then prepare()
+        commandLine = New ObjectModel.ReadOnlyCollection(Of String)(arguments)
         Dim ui As New Thread(AddressOf Run)
         ui.SetApartmentState(ApartmentState.STA)
         ui.IsBackground = True
@@ -43,11 +50,12 @@ Public Class AppWindow
         shown.Wait()
     End Sub
 
-    ''' <summary>What a test class puts into the folder before the start.</summary>
-    Protected Overridable Sub Prepare()
-    End Sub
+    Private ReadOnly commandLine As ObjectModel.ReadOnlyCollection(Of String)
 
     Private Sub Run()
+        ' The application framework hands the program its arguments, as its start does; My.Application
+        ' is one for each thread.
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(Gold_PassCage.My.MyProject.Application, commandLine)
         Form = New Form1()
         Dim watcher As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler watcher.Tick, AddressOf AnswerDialogs
@@ -69,6 +77,14 @@ Public Class AppWindow
         End SyncLock
     End Sub
 
+    ''' <summary>The file to give the next open or save dialog.</summary>
+    Public Sub AnswerFile(ByVal file As String)
+        SyncLock answers
+            fileAnswers.Enqueue(file)
+        End SyncLock
+    End Sub
+    Private ReadOnly fileAnswers As New Queue(Of String)
+
     ''' <summary>The text of every message box shown so far; reading it forgets them.</summary>
     Public Function Messages() As List(Of String)
         SyncLock messageTexts
@@ -82,6 +98,17 @@ Public Class AppWindow
         For Each dialog As Form In Application.OpenForms.Cast(Of Form)().ToList()
             Dim textField As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
             Dim buttons As List(Of Button) = dialog.Controls.OfType(Of Button)().ToList()
+            If dialog.InvokeRequired Then Continue For
+            If textField Is Nothing AndAlso dialog.Visible AndAlso dialog.GetType().Name = "DialogForm" AndAlso answered.Add(dialog) Then
+                ' A file dialog: the file name goes into the box beside "File name:", then Open or Save.
+                Dim label As Label = dialog.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
+                Dim nameBox As ComboBox = dialog.Controls.OfType(Of ComboBox)().OrderBy(Function(c) Math.Abs(c.Top - label.Top)).First()
+                SyncLock answers
+                    nameBox.Text = fileAnswers.Dequeue()
+                End SyncLock
+                buttons.First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                Continue For
+            End If
             If textField Is Nothing OrElse Not dialog.Visible OrElse buttons.Count = 0 OrElse Not answered.Add(dialog) Then Continue For
             SyncLock messageTexts
                 messageTexts.Add(CStr(textField.GetValue(dialog)))
@@ -157,6 +184,15 @@ Public Class AppWindow
         Act(Sub() onKeyDown.Invoke(target, {New KeyEventArgs(keys)}))
     End Sub
 
+    ''' <summary>
+    ''' Raises an event as the system does: OnClick for a control that is not a button (a check button,
+    ''' the tray icon), OnDeactivate for a window the window manager minimizes.
+    ''' </summary>
+    Public Sub Raise(ByVal target As Object, ByVal handler As String)
+        Dim onEvent As MethodInfo = target.GetType().GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(EventArgs)}, Nothing)
+        Act(Sub() onEvent.Invoke(target, {EventArgs.Empty}))
+    End Sub
+
     Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
         Dim limit As Date = Now.AddSeconds(seconds)
         While Not Read(condition)
@@ -165,8 +201,9 @@ Public Class AppWindow
         End While
     End Sub
 
+    ''' <summary>Closes the window once the nag lets it (a disabled window does not close).</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Not closed Then Act(Sub() Form.Close())
+        If Not closed Then Ready().Act(Sub() Form.Close())
         closed = True
     End Sub
     Private closed As Boolean

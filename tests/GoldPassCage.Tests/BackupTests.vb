@@ -2,10 +2,12 @@ Public Class BackupWindow
     Inherits AppWindow
     Public Shared ReadOnly BackupFolder As String = Path.Combine(UserFolder, "Backup")
 
-    Protected Overrides Sub Prepare()
-        Directory.CreateDirectory(BackupFolder)
-        File.WriteAllText(Path.Combine(BackupFolder, "2026.1.2 10-0-0-0.gpc"), "first")
-        File.WriteAllText(Path.Combine(BackupFolder, "2026.1.3 10-0-0-0.gpc"), "second")
+    Public Sub New()
+        MyBase.New(Sub()
+                       Directory.CreateDirectory(BackupFolder)
+                       File.WriteAllText(Path.Combine(BackupFolder, "2026.1.2 10-0-0-0.gpc"), "first")
+                       File.WriteAllText(Path.Combine(BackupFolder, "2026.1.3 10-0-0-0.gpc"), "second")
+                   End Sub)
     End Sub
 End Class
 
@@ -30,6 +32,14 @@ Public Class BackupTests
         Assert.Equal(before + 1, copies.Length)
         Assert.Contains(copies, Function(copy) File.ReadAllBytes(copy).SequenceEqual(File.ReadAllBytes(AppWindow.PassFile)))
         Assert.True(window.Read(Function() f.KryptonGroup15.Visible))
+    End Sub
+
+    <Fact>
+    Public Sub OpeningTheTabListsTheBackups()
+        window.Open(f.XtraTabPage1)
+        Dim listed = window.Read(Function() f.listZálohy.Items.Cast(Of String)().ToList())
+        Assert.Contains("2026.1.2 10-0-0-0.gpc", listed)
+        Assert.Equal(Directory.GetFiles(BackupWindow.BackupFolder).Length, listed.Count)
     End Sub
 
     <Fact>

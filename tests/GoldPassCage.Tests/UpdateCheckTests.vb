@@ -39,6 +39,9 @@ Public Class UpdateCheckTests
             window.WaitFor(Function() f.lblWebVerze.Text = "1.3")
             Assert.True(window.Read(Function() f.btnStáhnouNovouVerzi.Visible))
             Assert.Equal(Color.FromArgb(255, 128, 255), window.Read(Function() f.panAktual.StateCommon.Back.Color1))
+            ' The download page opens in a WebBrowser, which has no engine here: the click only must not fail.
+            window.Ready().Click(f.TabHome, f.btnStáhnouNovouVerzi)
+            Assert.Empty(window.Messages())
         End Using
     End Sub
 
