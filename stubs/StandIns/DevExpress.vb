@@ -34,13 +34,6 @@ Namespace DevExpress.XtraTab
 
     Public Class TabPageChangedEventArgs
         Inherits EventArgs
-        Public ReadOnly Property PrevPage As XtraTabPage
-        Public ReadOnly Property Page As XtraTabPage
-
-        Public Sub New(ByVal prevPage As XtraTabPage, ByVal page As XtraTabPage)
-            Me.PrevPage = prevPage
-            Me.Page = page
-        End Sub
     End Class
 
     Public Class PageAppearance
@@ -103,7 +96,6 @@ Namespace DevExpress.XtraTab
         Public Property PaintStyleName As String
         Public ReadOnly Property LookAndFeel As New LookAndFeel.UserLookAndFeel
         Public Event SelectedPageChanged(ByVal sender As Object, ByVal e As TabPageChangedEventArgs)
-        Private previousPage As XtraTabPage
 
         Public Sub New()
             ' The pages have images and no text: a fixed width keeps every tab wide enough to click.
@@ -143,9 +135,7 @@ Namespace DevExpress.XtraTab
 
         Protected Overrides Sub OnSelectedIndexChanged(ByVal e As EventArgs)
             MyBase.OnSelectedIndexChanged(e)
-            Dim page As XtraTabPage = SelectedTabPage
-            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(previousPage, page))
-            previousPage = page
+            RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs())
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
