@@ -223,9 +223,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub timNašeptávání_Tick(sender As Object, e As EventArgs)
-        ' The steps run only while both shown fields are non-empty. Otherwise the tick does
-        ' nothing and the interval stays as it is.
-        If (tbUsername.Text <> "") And (tbPassword.Text <> "") Then
+        ' The copy steps run only while both shown fields are non-empty. Otherwise the tick moves
+        ' on to the clearing step, so every run ends.
+        If ((tbUsername.Text <> "") And (tbPassword.Text <> "")) Or timNašeptávání.Interval = 10000 Then
             niNotify.Visible = True
             ' The interval doubles as the step marker: 1000 copies the user name, 7000 the
             ' password, and 10000 clears the clipboard and stops. Every branch sets the next
@@ -234,18 +234,18 @@ Partial Public Class Form1
             If timNašeptávání.Interval = 1000 Then
                 Try
                     My.Computer.Clipboard.SetText(NotifyJmenoAHeslo(0))
+                    niNotify.ShowBalloonTip(5, "Uživatelské jméno připraveno ve schránce", NotifyJmenoAHeslo(0), ToolTipIcon.Info)
                 Catch ex As Exception
 
                 End Try
-                niNotify.ShowBalloonTip(5, "Uživatelské jméno připraveno ve schránce", NotifyJmenoAHeslo(0), ToolTipIcon.Info)
                 timNašeptávání.Interval = 7000
             ElseIf timNašeptávání.Interval = 7000 Then
                 Try
                     My.Computer.Clipboard.SetText(NotifyJmenoAHeslo(1))
+                    niNotify.ShowBalloonTip(5, "Heslo připraveno ve schránce", NotifyJmenoAHeslo(1), ToolTipIcon.Info)
                 Catch ex As Exception
 
                 End Try
-                niNotify.ShowBalloonTip(5, "Heslo připraveno ve schránce", NotifyJmenoAHeslo(1), ToolTipIcon.Info)
                 timNašeptávání.Interval = 10000
             ElseIf timNašeptávání.Interval = 10000 Then
                 Try
@@ -258,6 +258,8 @@ Partial Public Class Form1
                 timNašeptávání.Enabled = False
                 niNotify.Visible = False
             End If
+        Else
+            timNašeptávání.Interval = 10000
         End If
     End Sub
 

@@ -264,46 +264,46 @@ Partial Public Class Form1
 
     Private Sub timNašeptávání_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timNašeptávání.Tick
 
-        ' The text boxes must both be non-empty at tick time, or the tick does nothing except
-        ' advance the counter.
-        If tbUsername.Text <> "" And tbPassword.Text <> "" Then
+        ' The text boxes must both be non-empty at tick time for the copy steps; the clearing step
+        ' runs in any case, so every run ends.
+        If (tbUsername.Text <> "" And tbPassword.Text <> "") Or našeptávacíHodnota = numClear.Value Then
             niNotify.Visible = True
             ' ElseIf order decides ties. If two settings are equal, the name beats the password
             ' and both beat clearing.
             If našeptávacíHodnota = numJméno.Value Then
                 Try
                     My.Computer.Clipboard.SetText(NotifyJmenoAHeslo(0))
+                    ' Masking overwrites the stored copy, so it must come after the clipboard is set.
+                    ' "alice" becomes "*****" in the balloon.
+                    If chbNašeptávání.Checked = False Then
+                        For i As Integer = 1 To NotifyJmenoAHeslo(0).Length
+                            If i = 1 Then
+                                NotifyJmenoAHeslo(0) = ""
+                            End If
+                            NotifyJmenoAHeslo(0) += "*"
+                        Next i
+                    End If
+
+                    niNotify.ShowBalloonTip(5, "Uživatelské jméno připraveno ve schránce", NotifyJmenoAHeslo(0), ToolTipIcon.Info)
                 Catch ex As Exception
 
                 End Try
-                ' Masking overwrites the stored copy, so it must come after the clipboard is set.
-                ' "alice" becomes "*****" in the balloon.
-                If chbNašeptávání.Checked = False Then
-                    For i As Integer = 1 To NotifyJmenoAHeslo(0).Length
-                        If i = 1 Then
-                            NotifyJmenoAHeslo(0) = ""
-                        End If
-                        NotifyJmenoAHeslo(0) += "*"
-                    Next i
-                End If
-
-                niNotify.ShowBalloonTip(5, "Uživatelské jméno připraveno ve schránce", NotifyJmenoAHeslo(0), ToolTipIcon.Info)
             ElseIf našeptávacíHodnota = numHeslo.Value Then
                 Try
                     My.Computer.Clipboard.SetText(NotifyJmenoAHeslo(1))
+
+                    If chbNašeptávání.Checked = False Then
+                        For i As Integer = 1 To NotifyJmenoAHeslo(1).Length
+                            If i = 1 Then
+                                NotifyJmenoAHeslo(1) = ""
+                            End If
+                            NotifyJmenoAHeslo(1) += "*"
+                        Next i
+                    End If
+                    niNotify.ShowBalloonTip(5, "Heslo připraveno ve schránce", NotifyJmenoAHeslo(1), ToolTipIcon.Info)
                 Catch ex As Exception
 
                 End Try
-
-                If chbNašeptávání.Checked = False Then
-                    For i As Integer = 1 To NotifyJmenoAHeslo(1).Length
-                        If i = 1 Then
-                            NotifyJmenoAHeslo(1) = ""
-                        End If
-                        NotifyJmenoAHeslo(1) += "*"
-                    Next i
-                End If
-                niNotify.ShowBalloonTip(5, "Heslo připraveno ve schránce", NotifyJmenoAHeslo(1), ToolTipIcon.Info)
             ElseIf našeptávacíHodnota = numClear.Value Then
                 Try
                     My.Computer.Clipboard.Clear()
