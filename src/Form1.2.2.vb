@@ -92,7 +92,7 @@ Cyklus:
 
     Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
-            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "\pass.dll", FileIO.UIOption.OnlyErrorDialogs, FileIO.RecycleOption.DeletePermanently)
+            My.Computer.FileSystem.DeleteFile(My.Application.Info.DirectoryPath + "\pass.dll")
         Catch ex As Exception
 
         End Try
