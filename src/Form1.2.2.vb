@@ -363,7 +363,7 @@ Cyklus:
 
     Private Sub btnStáhnouNovouVerzi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStáhnouNovouVerzi.Click
         Dim wb1 As New WebBrowser
-        wb1.Url = New Uri("http://www.vendor-web.example/download/gpc.exe")
+        wb1.Url = New Uri("https://www.vendor-web.example/download/gpc.exe")
     End Sub
 
     Private Sub timNeaktivováno_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timNeaktivováno.Tick

@@ -427,7 +427,7 @@ Partial Public Class Form1
 
     Private Sub btnStáhnouNovouVerzi_Click(sender As System.Object, e As System.EventArgs) Handles btnStáhnouNovouVerzi.Click
         Dim tempweb As New WebBrowser
-        tempweb.Url = New Uri("http://downloads.example/download/gpc.exe")
+        tempweb.Url = New Uri("https://downloads.example/download/gpc.exe")
     End Sub
 
     Private Sub timNeaktivováno_Tick(sender As System.Object, e As System.EventArgs) Handles timNeaktivováno.Tick
