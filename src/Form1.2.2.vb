@@ -351,6 +351,7 @@ Cyklus:
             End If
 
         Catch ex As Exception
+            FileClose(1)
             btnStáhnouNovouVerzi.Visible = False
             panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
             Me.Refresh()

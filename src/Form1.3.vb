@@ -417,6 +417,7 @@ Partial Public Class Form1
                 Me.Refresh()
             End If
         Catch ex As Exception
+            FileClose(1)
             btnStáhnouNovouVerzi.Visible = False
             panAktual.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
             Me.Refresh()
