@@ -117,13 +117,13 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub numOpacity_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numOpacity.ValueChanged
+        Me.Opacity = CDbl(numOpacity.Value / 100)
         If numOpacity.Value <> 20 Then
             If CDbl(ini.ReadString("General", "Opac", 100)) <> numOpacity.Value Then
                 panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
                 KryptonLabel24.Text = "Stav nastavení: Neuložené změny"
                 btnSetSave.Visible = True
                 Me.Refresh()
-                Me.Opacity = CDbl(numOpacity.Value / 100)
             End If
         End If
     End Sub
