@@ -233,12 +233,13 @@ kon:
                 inipass.Write(tbEditTitle.Text, "Password", tbEditPass.Text)
                 inipass.Write(tbEditTitle.Text, "Comment", tbEditComment.Text)
                 'Zabalení
-                Dim vytvoreniZIP As New Ionic.Zip.ZipFile
-                vytvoreniZIP.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed   'Úroveň komprese
-                vytvoreniZIP.Password = tbZápisPass.Text
-                vytvoreniZIP.Encryption = Ionic.Zip.EncryptionAlgorithm.WinZipAes128   'Zašifrování AES-128
-                vytvoreniZIP.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")                    ' Soubor, který se bude přidávat do archivu, podsložky pro soubor
-                vytvoreniZIP.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")                 'Uložení archivu na daný disk
+                Using vytvoreniZIP As New Ionic.Zip.ZipFile
+                    vytvoreniZIP.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed   'Úroveň komprese
+                    vytvoreniZIP.Password = tbZápisPass.Text
+                    vytvoreniZIP.Encryption = Ionic.Zip.EncryptionAlgorithm.WinZipAes128   'Zašifrování AES-128
+                    vytvoreniZIP.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")                    ' Soubor, který se bude přidávat do archivu, podsložky pro soubor
+                    vytvoreniZIP.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")                 'Uložení archivu na daný disk
+                End Using
                 panWrite.Visible = False
                 KryptonGroup15.Visible = True
                 KryptonLabel42.Text = "Vytvoření nového záznamu"
@@ -305,12 +306,13 @@ kon:
             Try
                 inipass.DeleteSection(tbSmazat.Text)
                 'Zabalení
-                Dim vytvoreniZIP As New Ionic.Zip.ZipFile
-                vytvoreniZIP.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed   'Úroveň komprese
-                vytvoreniZIP.Password = tbDelete.Text
-                vytvoreniZIP.Encryption = Ionic.Zip.EncryptionAlgorithm.WinZipAes128   'Zašifrování AES-128
-                vytvoreniZIP.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")                    ' Soubor, který se bude přidávat do archivu, podsložky pro soubor
-                vytvoreniZIP.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")                 'Uložení archivu na daný disk
+                Using vytvoreniZIP As New Ionic.Zip.ZipFile
+                    vytvoreniZIP.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed   'Úroveň komprese
+                    vytvoreniZIP.Password = tbDelete.Text
+                    vytvoreniZIP.Encryption = Ionic.Zip.EncryptionAlgorithm.WinZipAes128   'Zašifrování AES-128
+                    vytvoreniZIP.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")                    ' Soubor, který se bude přidávat do archivu, podsložky pro soubor
+                    vytvoreniZIP.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")                 'Uložení archivu na daný disk
+                End Using
                 panDelete.Visible = False
                 KryptonGroup15.Visible = True
                 lbZáznamy.Items.Clear()

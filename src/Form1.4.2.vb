@@ -54,16 +54,17 @@ Partial Public Class Form1
                 End If
                 If passtest Then
                     Try
-                        Dim zip As ZipFile = New ZipFile
-                        zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                        ' Equal to tbNewPass here, because the match check above passed.
-                        zip.Password = tbNewPass2.Text
-                        ' The archive is rebuilt from pass.dll under WinZip AES-128 with the new
-                        ' password. The empty directory argument stores the file at the archive
-                        ' root.
-                        zip.Encryption = EncryptionAlgorithm.WinZipAes128
-                        zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                        zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                        Using zip As ZipFile = New ZipFile
+                            zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                            ' Equal to tbNewPass here, because the match check above passed.
+                            zip.Password = tbNewPass2.Text
+                            ' The archive is rebuilt from pass.dll under WinZip AES-128 with the new
+                            ' password. The empty directory argument stores the file at the archive
+                            ' root.
+                            zip.Encryption = EncryptionAlgorithm.WinZipAes128
+                            zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                            zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                        End Using
                         panZněnaHesla.Visible = False
                         KryptonGroup15.Visible = True
                         ' The list is refilled from the INI section names after the rewrite.
@@ -99,12 +100,13 @@ Partial Public Class Form1
 
 
                     Try
-                        Dim zip As ZipFile = New ZipFile()
-                        zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                        zip.Password = tbNewPass.Text
-                        zip.Encryption = EncryptionAlgorithm.WinZipAes128
-                        zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                        zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                        Using zip As ZipFile = New ZipFile()
+                            zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                            zip.Password = tbNewPass.Text
+                            zip.Encryption = EncryptionAlgorithm.WinZipAes128
+                            zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                            zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                        End Using
                         panZněnaHesla.Visible = False
                         KryptonGroup15.Visible = True
                         ' After the first archive is saved, the form switches to change mode, so

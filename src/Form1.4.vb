@@ -298,12 +298,13 @@ Partial Public Class Form1
                 inipass.Write(tbEditTitle.Text, "Password", tbEditPass.Text)
                 inipass.Write(tbEditTitle.Text, "Comment", tbEditComment.Text)
 
-                Dim zip As ZipFile = New ZipFile()
-                zip.CompressionLevel = CompressionLevel.BestSpeed
-                zip.Password = tbZápisPass.Text
-                zip.Encryption = EncryptionAlgorithm.WinZipAes128
-                zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                Using zip As ZipFile = New ZipFile()
+                    zip.CompressionLevel = CompressionLevel.BestSpeed
+                    zip.Password = tbZápisPass.Text
+                    zip.Encryption = EncryptionAlgorithm.WinZipAes128
+                    zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                    zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                End Using
                 panWrite.Visible = False
                 KryptonGroup15.Visible = True
                 'vyprázdnění
@@ -383,12 +384,13 @@ Partial Public Class Form1
 
                 inipass.DeleteSection(tbSmazat.Text)
 
-                Dim zip As ZipFile = New ZipFile()
-                zip.CompressionLevel = CompressionLevel.BestSpeed
-                zip.Password = tbDelete.Text
-                zip.Encryption = EncryptionAlgorithm.WinZipAes128
-                zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                Using zip As ZipFile = New ZipFile()
+                    zip.CompressionLevel = CompressionLevel.BestSpeed
+                    zip.Password = tbDelete.Text
+                    zip.Encryption = EncryptionAlgorithm.WinZipAes128
+                    zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                    zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                End Using
                 panDelete.Visible = False
                 KryptonGroup15.Visible = True
                 'vypsání názvů

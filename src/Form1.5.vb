@@ -66,15 +66,16 @@ Partial Public Class Form1
             End If
             If existparse = True Then
                 Try
-                    Dim zzip22 As New ZipFile()
-                    zzip22.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                    ' tbNewPass2 equals tbNewPass here, because a mismatch cleared the flag above.
-                    zzip22.Password = tbNewPass2.Text
-                    zzip22.Encryption = EncryptionAlgorithm.WinZipAes128
-                    ' pass.dll goes into the archive root, and the new archive holds only that
-                    ' file. Saving replaces the existing passfile.gpc under the new password.
-                    zzip22.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                    zzip22.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                    Using zzip22 As New ZipFile()
+                        zzip22.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                        ' tbNewPass2 equals tbNewPass here, because a mismatch cleared the flag above.
+                        zzip22.Password = tbNewPass2.Text
+                        zzip22.Encryption = EncryptionAlgorithm.WinZipAes128
+                        ' pass.dll goes into the archive root, and the new archive holds only that
+                        ' file. Saving replaces the existing passfile.gpc under the new password.
+                        zzip22.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                        zzip22.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                    End Using
                     panZněnaHesla.Visible = False
                     KryptonGroup15.Visible = True
                     lbZáznamy.Items.Clear()
@@ -113,12 +114,13 @@ Partial Public Class Form1
             ' correct the fields and click again.
             If existparse2 = True Then
                 Try
-                    Dim zzip33 As New ZipFile()
-                    zzip33.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                    zzip33.Password = tbNewPass.Text
-                    zzip33.Encryption = EncryptionAlgorithm.WinZipAes128
-                    zzip33.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "") 'potřebuje tenhle prázdný soubor, aby rozbalil na správné umístění
-                    zzip33.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                    Using zzip33 As New ZipFile()
+                        zzip33.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                        zzip33.Password = tbNewPass.Text
+                        zzip33.Encryption = EncryptionAlgorithm.WinZipAes128
+                        zzip33.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "") 'potřebuje tenhle prázdný soubor, aby rozbalil na správné umístění
+                        zzip33.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                    End Using
                     panZněnaHesla.Visible = False
                     KryptonGroup15.Visible = True
                     ' Switches the form into change mode so the next click takes the "Ok" branch
