@@ -69,6 +69,8 @@ Public Class TrayTests
         ' Minimizing needs a window manager, as on the desktop the program runs on.
         Using windowManager As Process = Process.Start(New ProcessStartInfo("openbox") With {.UseShellExecute = False}), window As New SeededWindow(Sub() File.WriteAllLines(AppWindow.SetIni, {"[General]", "HideToSysTray=True"}))
             Dim f = window.Ready().Form
+            ' The user minimizes the window in use; a window manager started after it does not focus it.
+            window.Act(Sub() f.Activate())
             window.Act(Sub() f.WindowState = FormWindowState.Minimized)
             window.WaitFor(Function() Not f.Visible, 10)
             Assert.True(window.Read(Function() f.niNotify.Visible))
