@@ -11,7 +11,7 @@ Partial Public Class Form1
     ''' The button text picks the mode. "Ok" changes the master password of an existing archive; any
     ''' other text creates the archive for the first time.
     ''' </summary>
-    Private Sub KryptonButton10_Click(sender As Object, e As EventArgs)
+    Private Sub btnVytvořeníHesla_Click(sender As Object, e As EventArgs)
         Select Case btnVytvořeníHesla.Text
             Case "Ok"
                 Dim fileName As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
@@ -195,7 +195,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonButton10_Click_1(sender As Object, e As EventArgs)
+    Private Sub KryptonButton10_Click(sender As Object, e As EventArgs)
         ' Without activation the timed helper does not start.
         If aktivováno = False Then
             MsgBox("Tato akce vyžaduje aktivaci")

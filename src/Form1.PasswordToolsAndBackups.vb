@@ -10,7 +10,7 @@ Partial Public Class Form1
 
     Private Sub tbNewPass2_KeyDown(sender As Object, e As KeyEventArgs) Handles tbNewPass2.KeyDown
         If e.KeyCode = Keys.Enter Then
-            KryptonButton10_Click(Nothing, Nothing)
+            btnVytvořeníHesla_Click(Nothing, Nothing)
         End If
     End Sub
 
@@ -18,7 +18,7 @@ Partial Public Class Form1
     ''' Shared create/change handler. Button text "Ok" means a master password already exists and
     ''' the old one must be proven; any other text means the first archive is being created.
     ''' </summary>
-    Private Sub KryptonButton10_Click(sender As Object, e As EventArgs) Handles btnVytvořeníHesla.Click
+    Private Sub btnVytvořeníHesla_Click(sender As Object, e As EventArgs) Handles btnVytvořeníHesla.Click
         If btnVytvořeníHesla.Text = "Ok" Then
             ' The per-user archive lives in a folder named after the signed-in Windows user under
             ' the application directory.
@@ -229,7 +229,7 @@ Partial Public Class Form1
     ''' Starts timed sign-in help. It needs activation and a selected entry, and it refuses to start
     ''' while a previous run's timer is still going.
     ''' </summary>
-    Private Sub KryptonButton10_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton10.Click
+    Private Sub KryptonButton10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton10.Click
         If aktivováno = False Then
             MsgBox("Tato akce vyžaduje aktivaci")
         Else
@@ -340,7 +340,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonCheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbNašeptávání.CheckedChanged
+    Private Sub chbNašeptávání_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chbNašeptávání.CheckedChanged
         ' Any settings change marks the panel as unsaved and shows the save button. Refresh
         ' repaints at once rather than waiting for the message loop.
         panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
@@ -483,7 +483,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub KryptonButton29_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton29.Click, KryptonButton20.Click
+    Private Sub KryptonButton29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton29.Click, KryptonButton20.Click
         If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc") = False Then
             MsgBox("Soubor s hesly nelze exportovat, protože neexistuje")
         Else

@@ -134,7 +134,7 @@ Partial Public Class Form1
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub KryptonButton2_Click_1(sender As System.Object, e As System.EventArgs) Handles KryptonButton2.Click
+    Private Sub KryptonButton2_Click(sender As System.Object, e As System.EventArgs) Handles KryptonButton2.Click
         Try
             Process.Start("mailto:contact@progweb.example")
         Catch ex As Exception
@@ -355,7 +355,7 @@ kon:
     End Sub
     Private Sub tbNewPass2_KeyDown(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
         If e.KeyCode = Keys.Enter Then
-            KryptonButton10_Click(Nothing, Nothing)
+            btnVytvořeníHesla_Click(Nothing, Nothing)
         End If
     End Sub
 #End Region

@@ -163,7 +163,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub KryptonButton2_Click_1(sender As Object, e As EventArgs) Handles KryptonButton2.Click
+    Private Sub KryptonButton2_Click(sender As Object, e As EventArgs) Handles KryptonButton2.Click
         Try
             Process.Start("mailto:info@programweb.example")
         Catch ex As Exception
