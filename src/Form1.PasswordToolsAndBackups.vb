@@ -22,12 +22,12 @@ Partial Public Class Form1
         If btnVytvořeníHesla.Text = "Ok" Then
             ' The per-user archive lives in a folder named after the signed-in Windows user under
             ' the application directory.
-            Dim zip As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
+            Dim ZipToExtract As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
 
-            Dim existparse As Boolean = True
+            Dim passtest As Boolean = True
             ' This is outside any Try, so an exception from opening the archive leaves the handler
             ' unhandled.
-            Using zf As ZipFile = ZipFile.Read(zip)
+            Using zf As ZipFile = ZipFile.Read(ZipToExtract)
                 zf.Password = tbLastPass.Text
                 For Each entry As ZipEntry In zf
                     Try
@@ -35,13 +35,13 @@ Partial Public Class Form1
                             ' The flag is cleared before extracting and set again only after a
                             ' successful extract. A wrong old password fails the extract, which
                             ' shows the message and leaves the whole handler.
-                            existparse = False
+                            passtest = False
                             ' Extraction goes to a scratch "test" folder that is removed right
                             ' after, so the real files are untouched by the check. If the archive
                             ' has no entries, the loop never runs and the old password is not
                             ' checked.
                             entry.Extract(My.Application.Info.DirectoryPath & "\test", ExtractExistingFileAction.OverwriteSilently)
-                            existparse = True
+                            passtest = True
                             My.Computer.FileSystem.DeleteDirectory(My.Application.Info.DirectoryPath & "\test", FileIO.DeleteDirectoryOption.DeleteAllContents)
 
                         Catch ex As Exception
@@ -58,23 +58,23 @@ Partial Public Class Form1
             ' the "too short" message. The minimum is 4 characters.
             If tbNewPass.Text.Length < 4 Then
                 MsgBox("Heslo je příliš krátké")
-                existparse = False
+                passtest = False
 
             ElseIf tbNewPass.Text <> tbNewPass2.Text Then
                 MsgBox("Nová hesla se neshodují", MsgBoxStyle.Critical)
-                existparse = False
+                passtest = False
             End If
-            If existparse = True Then
+            If passtest = True Then
                 Try
-                    Using zzip22 As New ZipFile()
-                        zzip22.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                    Using zip As New ZipFile()
+                        zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
                         ' tbNewPass2 equals tbNewPass here, because a mismatch cleared the flag above.
-                        zzip22.Password = tbNewPass2.Text
-                        zzip22.Encryption = EncryptionAlgorithm.WinZipAes128
+                        zip.Password = tbNewPass2.Text
+                        zip.Encryption = EncryptionAlgorithm.WinZipAes128
                         ' pass.dll goes into the archive root, and the new archive holds only that
                         ' file. Saving replaces the existing passfile.gpc under the new password.
-                        zzip22.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
-                        zzip22.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                        zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "")
+                        zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
                     End Using
                     panZněnaHesla.Visible = False
                     KryptonGroup15.Visible = True
@@ -94,15 +94,15 @@ Partial Public Class Form1
 
         Else
             Dim zip2 As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
-            Dim existparse2 As Boolean = True
+            Dim passtest As Boolean = True
 
             If tbNewPass.Text.Length < 4 Then
                 MsgBox("Heslo je příliš krátké")
-                existparse2 = False
+                passtest = False
 
             ElseIf tbNewPass.Text <> tbNewPass2.Text Then
                 MsgBox("Nová hesla se neshodují", MsgBoxStyle.Critical)
-                existparse2 = False
+                passtest = False
             End If
             Try
                 inipass.Write("", "", "")
@@ -112,14 +112,14 @@ Partial Public Class Form1
 
             ' Validation failures only show a message and leave the form as it is, so the user can
             ' correct the fields and click again.
-            If existparse2 = True Then
+            If passtest = True Then
                 Try
-                    Using zzip33 As New ZipFile()
-                        zzip33.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
-                        zzip33.Password = tbNewPass.Text
-                        zzip33.Encryption = EncryptionAlgorithm.WinZipAes128
-                        zzip33.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "") 'potřebuje tenhle prázdný soubor, aby rozbalil na správné umístění
-                        zzip33.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
+                    Using zip As New ZipFile()
+                        zip.CompressionLevel = Ionic.Zlib.CompressionLevel.BestSpeed
+                        zip.Password = tbNewPass.Text
+                        zip.Encryption = EncryptionAlgorithm.WinZipAes128
+                        zip.AddFile(My.Application.Info.DirectoryPath & "\pass.dll", "") 'potřebuje tenhle prázdný soubor, aby rozbalil na správné umístění
+                        zip.Save(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc")
                     End Using
                     panZněnaHesla.Visible = False
                     KryptonGroup15.Visible = True

@@ -47,7 +47,7 @@ Partial Public Class Form1
         MYjumplist.Refresh()
 
     End Sub
-    Sub zápsiJumplistu()
+    Sub zápisJumplistu()
         Try
             MYjumplist = Microsoft.WindowsAPICodePack.Taskbar.JumpList.CreateJumpList
             MYjumplist.ClearAllUserTasks()
@@ -59,7 +59,7 @@ Partial Public Class Form1
     End Sub
     Private Sub timZápisJumplistu_Tick(sender As System.Object, e As System.EventArgs) Handles timZápisJumplistu.Tick
         timZápisJumplistu.Enabled = False
-        zápsiJumplistu()
+        zápisJumplistu()
         timZápisJumplistu.Enabled = False
     End Sub
     Private Sub KryptonNumericUpDown1_ValueChanged(sender As System.Object, e As System.EventArgs)

@@ -44,7 +44,7 @@ Partial Public Class Form1
         MYjumplist.Refresh()
     End Sub
 
-    Public Sub zápsiJumplistu()
+    Public Sub zápisJumplistu()
         Try
             MYjumplist = JumpList.CreateJumpList
             MYjumplist.ClearAllUserTasks()
@@ -55,7 +55,7 @@ Partial Public Class Form1
 
     Private Sub timZápisJumplistu_Tick(sender As Object, e As EventArgs) Handles timZápisJumplistu.Tick
         timZápisJumplistu.Enabled = False
-        zápsiJumplistu()
+        zápisJumplistu()
         timZápisJumplistu.Enabled = False
     End Sub
 
@@ -194,26 +194,26 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton4_Click(sender As Object, e As EventArgs) Handles KryptonButton4.Click
-        Dim Text As String = ""
+        Dim vysl As String = ""
         If tbEditTitle.Text = "" Then
-            Text = "Prázdný nadpis není povolen"
+            vysl = "Prázdný nadpis není povolen"
         Else
             If tbEditUsername.Text = "" Then
-                Text = "Prázdné uživatelské jméno není povoleno"
+                vysl = "Prázdné uživatelské jméno není povoleno"
             Else
                 If tbEditPass2.Text <> tbEditPass.Text Then
-                    Text = "Hesla nejsou shodná"
+                    vysl = "Hesla nejsou shodná"
                     tbEditPass2.Text = ""
                     tbEditPass.Text = ""
                 Else
                     If tbEditPass.Text = "" Then
-                        Text = "Heslo není zadáno"
+                        vysl = "Heslo není zadáno"
                     End If
                 End If
             End If
         End If
-        If Text <> "" Then
-            MsgBox(Text)
+        If vysl <> "" Then
+            MsgBox(vysl)
             Exit Sub
         End If
 

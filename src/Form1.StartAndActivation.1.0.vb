@@ -328,9 +328,9 @@ Cyklus:
 
     Private Sub timKontrolaAktualizace_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timKontrolaAktualizace.Tick
 
-        If actPokusůZkývá = 0 Then
+        If actPokusůZbývá = 0 Then
             timKontrolaAktualizace.Enabled = False
-        Else : actPokusůZkývá -= 1
+        Else : actPokusůZbývá -= 1
         End If
 
         Dim SummaryofFile As String

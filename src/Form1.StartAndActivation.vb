@@ -33,10 +33,10 @@ Partial Public Class Form1
 
         End Try
 
-        Dim tyck As Integer = ini.ReadInteger("Stat", "StSum", 0)
-        tyck += 1
-        ini.Write("Stat", "StSum", tyck)
-        lblStatSumStart.Text = tyck
+        Dim početSpuštění As Integer = ini.ReadInteger("Stat", "StSum", 0)
+        početSpuštění += 1
+        ini.Write("Stat", "StSum", početSpuštění)
+        lblStatSumStart.Text = početSpuštění
         lblStatLastStart.Text = ini.ReadString("Stat", "StLast", "-?-")
         ini.Write("Stat", "StLast", CStr(DateTime.Now))
 
@@ -392,12 +392,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub timKontrolaAktualizace_Tick(sender As System.Object, e As System.EventArgs) Handles timKontrolaAktualizace.Tick
-        ' actPokusůZkývá counts the remaining attempts. At zero the timer is stopped, but this
+        ' actPokusůZbývá counts the remaining attempts. At zero the timer is stopped, but this
         ' tick still reads the file once more.
-        If actPokusůZkývá = 0 Then
+        If actPokusůZbývá = 0 Then
             timKontrolaAktualizace.Enabled = False
         Else
-            actPokusůZkývá -= 1
+            actPokusůZbývá -= 1
         End If
 
         Dim WebVerze As String

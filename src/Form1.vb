@@ -7,7 +7,7 @@ Partial Public Class Form1
     Private components As System.ComponentModel.IContainer
     Dim ini As New Gold_PassCage.workIni.IniReader(My.Application.Info.DirectoryPath & "\set.ini")
     'verze pro které platí nastavení
-    Dim actPokusůZkývá As Integer = 7
+    Dim actPokusůZbývá As Integer = 7
     Dim pcverze As String = "1.2.1"
     Dim oznaceniprogramu As String = "2612"
     Dim aktivováno As Boolean = False
