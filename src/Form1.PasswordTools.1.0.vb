@@ -78,7 +78,6 @@ Partial Public Class Form1
                 Else
                 End If
             Case Else
-                Dim fileName As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
                 Dim passtest As Boolean = True
                 ' First-time creation has no old password to check, only the length and match
                 ' rules.
@@ -227,7 +226,7 @@ Partial Public Class Form1
     Private Sub timNašeptávání_Tick(sender As Object, e As EventArgs)
         ' The copy steps run only while both shown fields are non-empty. Otherwise the tick moves
         ' on to the clearing step, so every run ends.
-        If ((tbUsername.Text <> "") And (tbPassword.Text <> "")) Or timNašeptávání.Interval = 10000 Then
+        If (tbUsername.Text <> "" And tbPassword.Text <> "") Or timNašeptávání.Interval = 10000 Then
             niNotify.Visible = True
             ' The interval doubles as the step marker: 1000 copies the user name, 7000 the
             ' password, and 10000 clears the clipboard and stops. Every branch sets the next

@@ -93,7 +93,6 @@ Partial Public Class Form1
 
 
         Else
-            Dim zip2 As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
             Dim passtest As Boolean = True
 
             If tbNewPass.Text.Length < 4 Then
@@ -327,9 +326,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton16.Click
-        Dim mb As Integer
-        mb = MsgBox("Všechny neuložené změny budou zahozeny. Chcete pokračovat?", MsgBoxStyle.YesNo)
-        If mb = MsgBoxResult.Yes Then
+        If MsgBox("Všechny neuložené změny budou zahozeny. Chcete pokračovat?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
             KryptonLabel42.Text = "Vytvoření nového záznamu"
             tbEditTitle.Text = ""
             tbEditUrl.Text = ""
@@ -430,8 +427,7 @@ Partial Public Class Form1
     Private Sub KryptonButton19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles KryptonButton19.Click
         If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
             If My.Computer.FileSystem.FileExists(My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc") = True Then
-                Dim msg As Integer = MsgBox("Soubor s hesly u tohoto uživatele již existuje (může být i prázdný). Chcete ho nahradit?", MsgBoxStyle.YesNo)
-                If msg = MsgBoxResult.Yes Then
+                If MsgBox("Soubor s hesly u tohoto uživatele již existuje (může být i prázdný). Chcete ho nahradit?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
                     Try
                         Try
                             ' The old backup is deleted first because renaming onto an existing

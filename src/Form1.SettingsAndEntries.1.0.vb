@@ -117,7 +117,7 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub numOpacity_ValueChanged(sender As System.Object, e As System.EventArgs) Handles numOpacity.ValueChanged
-        Me.Opacity = CDbl(numOpacity.Value / 100)
+        Me.Opacity = numOpacity.Value / 100
         If numOpacity.Value <> 20 Then
             If CDbl(ini.ReadString("General", "Opac", 100)) <> numOpacity.Value Then
                 panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
@@ -179,7 +179,6 @@ kon:
         Catch ex As Exception
         End Try
         Dim passfile As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
-        Dim appDir As String = My.Application.Info.DirectoryPath
         Using objZip As ZipFile = ZipFile.Read(passfile)
             Dim e1 As ZipEntry
             objZip.Password = inputPass.Text

@@ -146,7 +146,7 @@ Partial Public Class Form1
     Private Sub numOpacity_ValueChanged(sender As Object, e As EventArgs) Handles numOpacity.ValueChanged
         Me.Opacity = numOpacity.Value / 100
         If numOpacity.Value <> 20 Then
-            If CDbl(ini.ReadString("General", "Opac", CStr(100))) <> numOpacity.Value Then
+            If CDbl(ini.ReadString("General", "Opac", "100")) <> numOpacity.Value Then
                 panSetZměny.StateCommon.Back.Color1 = Color.FromArgb(255, 192, 255)
                 KryptonLabel24.Text = "Stav nastavení: Neuložené změny"
                 btnSetSave.Visible = True
@@ -217,7 +217,7 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        panWrite.Location = New Point(CInt(((KryptonGroup15.Size.Width) - (panWrite.Size.Width)) / 2), CInt(((KryptonGroup15.Size.Height) - (panWrite.Size.Height)) / 2))
+        panWrite.Location = New Point(CInt((KryptonGroup15.Size.Width - panWrite.Size.Width) / 2), CInt((KryptonGroup15.Size.Height - panWrite.Size.Height) / 2))
         panWrite.Visible = True
         tbZápisPass.Text = ""
         tbZápisPass.Focus()
@@ -232,7 +232,6 @@ Partial Public Class Form1
         End Try
 
         Dim ZipToExtract As String = My.Application.Info.DirectoryPath & "\" & My.User.Name & "\passfile.gpc"
-        Dim directoryPath As String = My.Application.Info.DirectoryPath
         Using Zip1 As ZipFile = ZipFile.Read(ZipToExtract)
             Zip1.Password = inputPass.Text
             Dim zipEntry As ZipEntry
@@ -255,7 +254,7 @@ Partial Public Class Form1
         'vypsání názvů
         lbZáznamy.Items.Clear()
         For i As Integer = 0 To inipass.GetSectionNames.Count - 1
-            lbZáznamy.Items.Add((inipass.GetSectionNames()(i)))
+            lbZáznamy.Items.Add(inipass.GetSectionNames()(i))
         Next
 
 
@@ -320,7 +319,7 @@ Partial Public Class Form1
                 'vypsání názvů
                 lbZáznamy.Items.Clear()
                 For i As Integer = 0 To inipass.GetSectionNames.Count - 1
-                    lbZáznamy.Items.Add((inipass.GetSectionNames()(i)))
+                    lbZáznamy.Items.Add(inipass.GetSectionNames()(i))
                 Next
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -346,7 +345,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         If MsgBox("Opravdu chcete vybraný záznam smazat?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-            panDelete.Location = New Point(CInt(((KryptonGroup15.Size.Width) - (panDelete.Size.Width)) / 2), CInt(((KryptonGroup15.Size.Height) - (panDelete.Size.Height)) / 2))
+            panDelete.Location = New Point(CInt((KryptonGroup15.Size.Width - panDelete.Size.Width) / 2), CInt((KryptonGroup15.Size.Height - panDelete.Size.Height) / 2))
             panDelete.Visible = True
             tbDelete.Text = ""
             tbDelete.Focus()
@@ -396,7 +395,7 @@ Partial Public Class Form1
                 'vypsání názvů
                 lbZáznamy.Items.Clear()
                 For i As Integer = 0 To inipass.GetSectionNames.Count - 1
-                    lbZáznamy.Items.Add((inipass.GetSectionNames()(i)))
+                    lbZáznamy.Items.Add(inipass.GetSectionNames()(i))
                 Next
                 'vymazáních poznámek
                 tbTitle.Text = ""
@@ -426,7 +425,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton9_Click(sender As Object, e As EventArgs) Handles KryptonButton9.Click
-        panZněnaHesla.Location = New Point(CInt(((KryptonGroup15.Size.Width) - (panZněnaHesla.Size.Width)) / 2), CInt(((KryptonGroup15.Size.Height) - (panZněnaHesla.Size.Height)) / 2))
+        panZněnaHesla.Location = New Point(CInt((KryptonGroup15.Size.Width - panZněnaHesla.Size.Width) / 2), CInt((KryptonGroup15.Size.Height - panZněnaHesla.Size.Height) / 2))
         panZněnaHesla.Visible = True
         tbLastPass.Text = ""
         tbNewPass.Text = ""
