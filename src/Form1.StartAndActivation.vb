@@ -17,7 +17,7 @@ Partial Public Class Form1
             If MsgBox("Chyba 53/001- Přístup odepřen" & vbNewLine & "Chcete otevřít webovou stránku s řešením chyby?", vbYesNo) = MsgBoxResult.Yes Then
                 Try
                     Process.Start("http://downloads.example/Errors.html")
-                Catch ex22 As Exception
+                Catch ex1 As Exception
 
                 End Try
             End If
